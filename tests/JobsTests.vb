@@ -16,11 +16,11 @@ Public Class JobsTests
         Forms.Menu = Nothing
     End Sub
 
-    ''' <summary>Runs the message loop, so the timers tick, until f's caption has changed n times.</summary>
-    Friend Shared Function Captions(f As Form, Optional n As Integer = 6) As List(Of String)
+    ''' <summary>Runs the message loop, so the timers tick, until f's caption has changed six times.</summary>
+    Private Shared Function Captions(f As Form) As List(Of String)
         Dim seen As New List(Of String) From {f.Text}
         Dim sw = Stopwatch.StartNew()
-        While seen.Count <= n AndAlso sw.ElapsedMilliseconds < 5000
+        While seen.Count <= 6 AndAlso sw.ElapsedMilliseconds < 5000
             Application.DoEvents()
             If seen.Last() <> f.Text Then seen.Add(f.Text)
             Thread.Sleep(5)
@@ -31,7 +31,7 @@ Public Class JobsTests
     Private Shared ReadOnly Titres As String() = {" ", "Tic", "Tic Tac", "Tic Tac Toe"}
 
     ''' <summary>Each caption after the first change follows the ring of Titres.</summary>
-    Friend Shared Sub AssertCycle(seen As List(Of String))
+    Private Shared Sub AssertCycle(seen As List(Of String))
         Assert.True(seen.Count > 6, String.Join("|", seen))
         For i = 1 To seen.Count - 2
             Assert.Equal(Titres((Array.IndexOf(Titres, seen(i)) + 1) Mod 4), seen(i + 1))
@@ -53,6 +53,7 @@ Public Class JobsTests
 
         Private Sub Horloge_Tick(sender As Object, e As EventArgs) Handles Horloge.Tick
             Horloge.Stop()
+            ' A tick after the last step means the program is still running: Dequeue throws.
             Try
                 Pas.Dequeue()(MainForm)
                 Faits += 1
